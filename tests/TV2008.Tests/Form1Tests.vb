@@ -48,7 +48,7 @@ Public Class Form1Tests
                     Using answer As New Timer With {.Interval = 100}
                         AddHandler answer.Tick,
                             Sub()
-                                Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(open) open IsNot form)
+                                Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(open) open.Modal)
                                 If box Is Nothing Then Return
                                 title = box.Text
                                 message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
@@ -62,6 +62,23 @@ Public Class Form1Tests
                     Assert.Equal("현재 채널 : KBS1", form.Label1.Text)
                     Assert.Equal("mms://kbsilive.ktics.co.kr/kbsilive1m1", form.player.URL)
                 Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboutMenuShowsTheAboutWindowAgainAfterClose()
+        WithShownForm(
+            Sub(form)
+                form.제작자정보ToolStripMenuItem.PerformClick()
+                Dim about = Application.OpenForms.OfType(Of SplashScreen1)().Single()
+                Assert.True(about.Visible)
+                Assert.Equal({"독도TV 2008", "0.1", "가람소프트", "Close"},
+                             {about.ApplicationTitle.Text, about.Version.Text, about.Copyright.Text, about.Button1.Text})
+                about.Button1.PerformClick()
+                Assert.False(about.Visible)
+                form.제작자정보ToolStripMenuItem.PerformClick()
+                Assert.True(about.Visible)
+                about.Button1.PerformClick()
             End Sub)
     End Sub
 End Class
