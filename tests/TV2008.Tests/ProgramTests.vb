@@ -19,38 +19,47 @@ Public Class ProgramTests
         End Using
     End Function
 
-    ''' <summary>Starts the program and returns it once its menu bar is shown.</summary>
-    Private Shared Function Start(ByRef menu As String) As Process
-        Dim program = Process.Start(New ProcessStartInfo("bash", "start.sh") With {.WorkingDirectory = Root, .UseShellExecute = False})
-        menu = Run("timeout", "30 xdotool search --sync --onlyvisible --name ^MenuStrip1$").Trim()
-        Return program
-    End Function
-
-    <Fact>
-    Public Sub StartOpensTheMainWindow()
-        Dim menu As String = Nothing
-        Using program = Start(menu)
+    ''' <summary>Starts the program, hands it and its menu bar's window to the test once that is shown, then ends it.</summary>
+    Private Shared Sub WithStartedProgram(test As Action(Of Process, String))
+        Dim info As New ProcessStartInfo("bash", "start.sh") With {.WorkingDirectory = Root, .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using program = Process.Start(info)
             Try
-                Dim windows = Run("xdotool", "search --onlyvisible --name . getwindowname %@").Split(ChrW(10))
-                For Each shown In {"독도TV 2008 Version 0.1 Beta", "현재 채널 : 채널을 선택하세요!", "TV", "라디오", "음악방송", "MenuStrip1"}
-                    Assert.Contains(shown, windows)
-                Next
+                test(program, Run("timeout", "30 xdotool search --sync --onlyvisible --name ^MenuStrip1$").Trim())
             Finally
-                program.Kill()
+                If Not program.HasExited Then program.Kill()
             End Try
         End Using
     End Sub
 
     <Fact>
+    Public Sub StartOpensTheMainWindow()
+        WithStartedProgram(
+            Sub(program, menu)
+                Dim windows = Run("xdotool", "search --onlyvisible --name . getwindowname %@").Split(ChrW(10))
+                For Each shown In {"독도TV 2008 Version 0.1 Beta", "현재 채널 : 채널을 선택하세요!", "TV", "라디오", "음악방송", "MenuStrip1"}
+                    Assert.Contains(shown, windows)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExitEndsTheProcess()
-        Dim menu As String = Nothing
-        Using program = Start(menu)
-            Try
+        WithStartedProgram(
+            Sub(program, menu)
                 Run("xdotool", $"mousemove --window {menu} 20 10 click 1 sleep 1 mousemove --window {menu} 60 41 click 1")
                 Assert.True(program.WaitForExit(10000))
-            Finally
-                If Not program.HasExited Then program.Kill()
-            End Try
-        End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HomepageHandsItsAddressToTheStandInBrowserAndTheProgramGoesOn()
+        WithStartedProgram(
+            Sub(program, menu)
+                Run("xdotool", $"mousemove --window {menu} 75 10 click 1 sleep 1 mousemove --window {menu} 100 63 click 1")
+                Dim printed = program.StandardOutput.ReadLineAsync()
+                Assert.True(printed.Wait(10000))
+                Assert.Equal("http://homepage.example", printed.Result)
+                Assert.False(program.HasExited)
+            End Sub)
     End Sub
 End Class
