@@ -61,7 +61,7 @@ Partial Class Form1
         Me.파일ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.종료ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.도움말ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.제작자정보ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.프로그램정보ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.제작자홈페이지ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -463,16 +463,16 @@ Partial Class Form1
         '
         '도움말ToolStripMenuItem
         '
-        Me.도움말ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.제작자정보ToolStripMenuItem, Me.제작자홈페이지ToolStripMenuItem})
+        Me.도움말ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.프로그램정보ToolStripMenuItem, Me.제작자홈페이지ToolStripMenuItem})
         Me.도움말ToolStripMenuItem.Name = "도움말ToolStripMenuItem"
         Me.도움말ToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
         Me.도움말ToolStripMenuItem.Text = "도움말"
         '
-        '제작자정보ToolStripMenuItem
+        '프로그램정보ToolStripMenuItem
         '
-        Me.제작자정보ToolStripMenuItem.Name = "제작자정보ToolStripMenuItem"
-        Me.제작자정보ToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
-        Me.제작자정보ToolStripMenuItem.Text = "프로그램 정보"
+        Me.프로그램정보ToolStripMenuItem.Name = "프로그램정보ToolStripMenuItem"
+        Me.프로그램정보ToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.프로그램정보ToolStripMenuItem.Text = "프로그램 정보"
         '
         '제작자홈페이지ToolStripMenuItem
         '
@@ -545,7 +545,7 @@ Partial Class Form1
     Friend WithEvents 파일ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 종료ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 도움말ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 제작자정보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 프로그램정보ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents kbs1 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents kbs2 As System.Windows.Forms.Button

@@ -12,11 +12,7 @@ Public Class Form1
         End
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause decides the wiring, not the method name: this runs for
-    ''' 제작자정보ToolStripMenuItem, whose menu text is "프로그램 정보".
-    ''' </summary>
-    Private Sub 프로그램정보ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 제작자정보ToolStripMenuItem.Click
+    Private Sub 프로그램정보ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 프로그램정보ToolStripMenuItem.Click
         SplashScreen1.Show()
     End Sub
 

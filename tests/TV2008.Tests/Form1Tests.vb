@@ -69,14 +69,14 @@ Public Class Form1Tests
     Public Sub AboutMenuShowsTheAboutWindowAgainAfterClose()
         WithShownForm(
             Sub(form)
-                form.제작자정보ToolStripMenuItem.PerformClick()
+                form.프로그램정보ToolStripMenuItem.PerformClick()
                 Dim about = Application.OpenForms.OfType(Of SplashScreen1)().Single()
                 Assert.True(about.Visible)
                 Assert.Equal({"독도TV 2008", "0.1", "가람소프트", "Close"},
                              {about.ApplicationTitle.Text, about.Version.Text, about.Copyright.Text, about.Button1.Text})
                 about.Button1.PerformClick()
                 Assert.False(about.Visible)
-                form.제작자정보ToolStripMenuItem.PerformClick()
+                form.프로그램정보ToolStripMenuItem.PerformClick()
                 Assert.True(about.Visible)
                 about.Button1.PerformClick()
             End Sub)
