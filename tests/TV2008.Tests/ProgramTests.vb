@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Text
-
 ''' <summary>The real TV2008.exe, started by start.sh and clicked with xdotool on the X display.</summary>
 Public Class ProgramTests
     Private Shared ReadOnly Root As String = FindRoot(AppDomain.CurrentDomain.BaseDirectory)
